@@ -426,9 +426,8 @@ Public Class frmMain
     End Sub
 
     Private Sub cmbIMEMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIMEMode.SelectedIndexChanged
-        ' The list position is cast straight to ImeMode, so the combo must hold exactly the names
-        ' added by mprcIMEComboMake, in the order Enum.GetNames returns them.
-        txtTest.ImeMode = CType(cmbIMEMode.SelectedIndex, ImeMode)  'ImeModeに変換
+        ' The chosen name is parsed, since Enum.GetNames puts Inherit (-1) last, away from its value.
+        txtTest.ImeMode = [Enum].Parse(GetType(ImeMode), cmbIMEMode.SelectedItem)  'ImeModeに変換
     End Sub
 
 #End Region
