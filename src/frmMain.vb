@@ -376,7 +376,7 @@ Public Class frmMain
         txtTest.ScrollBars = ScrollBars.Both
     End Sub
 
-    Private Sub btnLeft_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtLeft.CheckedChanged
+    Private Sub rbtLeft_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtLeft.CheckedChanged
         txtTest.TextAlign = HorizontalAlignment.Left
     End Sub
 
