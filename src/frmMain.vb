@@ -189,7 +189,7 @@ Public Class frmMain
     End Sub
 
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
-        Dim ippoData As IDataObject
+        Dim objData As IDataObject
 
         ' An empty selection is skipped, so the clipboard label keeps its last value instead of
         ' showing data this window did not put there.
@@ -198,16 +198,16 @@ Public Class frmMain
             txtTest.Copy()
 
             'クリップボード内のデータが取得できる形式かどうか調べる
-            ippoData = Clipboard.GetDataObject
+            objData = Clipboard.GetDataObject
             ' If the clipboard holds no text format, the label keeps its previous value.
-            If ippoData.GetDataPresent(DataFormats.Text) Then
-                lblClipboard.Text = CType(ippoData.GetData(DataFormats.Text), String)
+            If objData.GetDataPresent(DataFormats.Text) Then
+                lblClipboard.Text = CType(objData.GetData(DataFormats.Text), String)
             End If
         End If
     End Sub
 
     Private Sub btnCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCut.Click
-        Dim ippoData As IDataObject
+        Dim objData As IDataObject
 
         ' Cut also raises TextChanged, which refreshes the text mirror and the length box.
         If txtTest.SelectionLength > 0 Then
@@ -215,9 +215,9 @@ Public Class frmMain
             txtTest.Cut()
 
             'クリップボード内のデータが取得できる形式かどうか調べる
-            ippoData = Clipboard.GetDataObject
-            If ippoData.GetDataPresent(DataFormats.Text) Then
-                lblClipboard.Text = CType(ippoData.GetData(DataFormats.Text), String)
+            objData = Clipboard.GetDataObject
+            If objData.GetDataPresent(DataFormats.Text) Then
+                lblClipboard.Text = CType(objData.GetData(DataFormats.Text), String)
             End If
         End If
     End Sub
@@ -232,14 +232,14 @@ Public Class frmMain
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        Dim intSelStrat As Integer
+        Dim intSelStart As Integer
         Dim intSelLength As Integer
 
         ' Only a negative start is refused, since Select throws on it. A start past the end of the
         ' text is clamped by the text box.
-        If Integer.TryParse(txtSelectionStart.Text, intSelStrat) AndAlso Integer.TryParse(txtSelectionLength.Text, intSelLength) AndAlso intSelStrat >= 0 Then
+        If Integer.TryParse(txtSelectionStart.Text, intSelStart) AndAlso Integer.TryParse(txtSelectionLength.Text, intSelLength) AndAlso intSelStart >= 0 Then
             '文字列の選択
-            txtTest.Select(intSelStrat, intSelLength)
+            txtTest.Select(intSelStart, intSelLength)
             ' Selecting from code raises neither KeyUp nor MouseUp, so the selected-text label is
             ' refreshed here.
             lblSelectedText.Text = txtTest.SelectedText
