@@ -157,15 +157,13 @@ Public Class frmMain
     Private Sub btnLines_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLines.Click
         Dim intLoopC As Integer
         Dim strLine() As String
-        Dim lblWork As Label
 
         ' The loop appends with +=, so the label must be emptied first.
         lblLines.Text = ""   'クリア
         strLine = txtTest.Lines
         '行数分のループ
         For intLoopC = 0 To strLine.GetUpperBound(0)
-            lblWork = lblLines
-            lblWork.Text += strLine(intLoopC) & Chr(13) + Chr(10)   '行表示
+            lblLines.Text += strLine(intLoopC) & Chr(13) + Chr(10)   '行表示
         Next
     End Sub
 
@@ -417,10 +415,9 @@ Public Class frmMain
 
     Private Sub mprcIMEComboMake()
         Dim strNameList() As String     '名前一覧
-        Dim enumIME As ImeMode          'IME
 
         'ImeMode列挙の一覧を取得
-        strNameList = [Enum].GetNames(enumIME.GetType)
+        strNameList = [Enum].GetNames(GetType(ImeMode))
         'IMEModeコンボボックスへの値追加
         cmbIMEMode.Items.AddRange(strNameList)
     End Sub
