@@ -163,7 +163,7 @@ Public Class frmMain
         strLine = txtTest.Lines
         '行数分のループ
         For intLoopC = 0 To strLine.GetUpperBound(0)
-            lblLines.Text += strLine(intLoopC) & Chr(13) + Chr(10)   '行表示
+            lblLines.Text += strLine(intLoopC) & vbCrLf   '行表示
         Next
     End Sub
 
@@ -248,7 +248,7 @@ Public Class frmMain
 
         If chkReadOnly.Checked = True Then
             '読み取り専用
-            txtTest.readonly = True
+            txtTest.ReadOnly = True
         Else
             txtTest.ReadOnly = False
         End If
